@@ -1,0 +1,6 @@
+''' <summary>
+''' Two visible multiline boxes whose preset text comes from the form resources.
+''' </summary>
+Public Class NotesForm
+
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' The DesignerGenerated attribute supplies a constructor that calls InitializeComponent.
+''' </summary>
+Public Class TextViewerForm
+End Class
