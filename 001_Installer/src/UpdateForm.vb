@@ -8,11 +8,11 @@ Public Class UpdateForm
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         Call N.B()
         ' A missing file stops the whole program through End before the window shows.
-        If My.Computer.FileSystem.FileExists(QrSettings.gv & StringDecoder.GetString495()) = False Then
+        If My.Computer.FileSystem.FileExists(QrSettings.AppPath & StringDecoder.GetString495()) = False Then
             MsgBox(StringDecoder.GetString496(), MsgBoxStyle.Critical, StringDecoder.GetString497())
             End
         End If
-        If My.Computer.FileSystem.FileExists(QrSettings.gv & StringDecoder.GetString498()) = False Then
+        If My.Computer.FileSystem.FileExists(QrSettings.AppPath & StringDecoder.GetString498()) = False Then
             MsgBox(StringDecoder.GetString499(), MsgBoxStyle.Critical, StringDecoder.GetString497())
             End
         End If
@@ -29,7 +29,7 @@ Public Class UpdateForm
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Counts matching files in all subfolders; Directory.GetFiles throws if the folder does
         ' not exist.
-        j.mv = Directory.GetFiles(QrSettings.gv & StringDecoder.GetString415(), StringDecoder.GetString501(), SearchOption.AllDirectories).Length
+        j.mv = Directory.GetFiles(QrSettings.AppPath & StringDecoder.GetString415(), StringDecoder.GetString501(), SearchOption.AllDirectories).Length
         ' Reset each run so a 1 left by Button4 does not carry over.
         N.rw = 0
         ProgressBar1.Visible = True
@@ -40,7 +40,7 @@ Public Class UpdateForm
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
-        Call B.MainForm.i.ShowDialog()
+        Call MainForm.Instance.ShowDialog()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

@@ -11,7 +11,7 @@ Public Class OptionsForm
         ' area.
         Width = 553
 
-        BackgroundImage = B.BackgroundSource.k.BackgroundImage
+        BackgroundImage = B.BackgroundSource.Current.BackgroundImage
 
         ' Only a stored 1 checks a box; any other value leaves it unchecked.
         If VSETTING_GetImportExportReisen_Checked = 1 Then
