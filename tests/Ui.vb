@@ -1,0 +1,61 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's modal dialogs the way a user does: a click opens the dialog, the script runs
+''' on it once it shows, and what it leaves open is closed. Message boxes are closed as they open and
+''' their captions collected.
+''' </summary>
+Module Ui
+
+    Function Drive(Of T As Form)(opener As Button, script As Action(Of T)) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim failure As Exception = Nothing
+        Dim justClosed As Boolean = False
+        Using closer As New Timer With {.Interval = 50}, runner As New Timer With {.Interval = 50}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(AddressOf IsMessageBox).ToList()
+                        If box.Visible Then
+                            captions.Add(box.Text)
+                            box.Close()
+                            justClosed = True
+                        End If
+                    Next
+                End Sub
+            AddHandler runner.Tick,
+                Sub()
+                    ' A message box that the dialog opens while it loads is closed, and its loop left, first.
+                    Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                    Dim waiting As Boolean = justClosed OrElse Application.OpenForms.Cast(Of Form)().Any(AddressOf IsMessageBox)
+                    justClosed = False
+                    If dialog Is Nothing OrElse waiting Then Return
+                    runner.Stop()
+                    Try
+                        script(dialog)
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                    If Not dialog.IsDisposed AndAlso dialog.Visible Then dialog.Close()
+                End Sub
+            closer.Start()
+            runner.Start()
+            opener.PerformClick()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Return captions
+    End Function
+
+    Private Function IsMessageBox(form As Form) As Boolean
+        Return form.GetType().Assembly Is GetType(Form).Assembly
+    End Function
+
+    ''' <summary>A shown main window, as the program starts it, with a fresh folder as the program's folder.</summary>
+    Function StartMainForm() As MainForm
+        QrSettings.AppPath = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(QrSettings.AppPath)
+        Dim main As New MainForm()
+        main.Show()
+        Return main
+    End Function
+
+End Module
