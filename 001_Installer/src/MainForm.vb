@@ -42,10 +42,14 @@ Public Class MainForm
         QrCodePictureBox.Image = QrCode
     End Sub
 
-    Private Sub QrSettingsButton_Click(sender As Object, e As EventArgs) Handles QrSettingsButton.Click
-        Using dialog As New QrSettingsForm()
+    Private Sub OpenDialog(Of T As {Form, New})()
+        Using dialog As New T()
             dialog.ShowDialog(Me)
         End Using
+    End Sub
+
+    Private Sub QrSettingsButton_Click(sender As Object, e As EventArgs) Handles QrSettingsButton.Click
+        OpenDialog(Of QrSettingsForm)()
     End Sub
 
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
@@ -54,33 +58,23 @@ Public Class MainForm
     End Sub
 
     Private Sub BrowserButton_Click(sender As Object, e As EventArgs) Handles BrowserButton.Click
-        Using dialog As New BrowserForm()
-            dialog.ShowDialog(Me)
-        End Using
+        OpenDialog(Of BrowserForm)()
     End Sub
 
     Private Sub SettingsButton_Click(sender As Object, e As EventArgs) Handles SettingsButton.Click
-        Using dialog As New SettingsForm()
-            dialog.ShowDialog(Me)
-        End Using
+        OpenDialog(Of SettingsForm)()
     End Sub
 
     Private Sub OptionsButton_Click(sender As Object, e As EventArgs) Handles OptionsButton.Click
-        Using dialog As New OptionsForm()
-            dialog.ShowDialog(Me)
-        End Using
+        OpenDialog(Of OptionsForm)()
     End Sub
 
     Private Sub AboutButton_Click(sender As Object, e As EventArgs) Handles AboutButton.Click
-        Using dialog As New AboutForm()
-            dialog.ShowDialog(Me)
-        End Using
+        OpenDialog(Of AboutForm)()
     End Sub
 
     Private Sub NotesButton_Click(sender As Object, e As EventArgs) Handles NotesButton.Click
-        Using dialog As New NotesForm()
-            dialog.ShowDialog(Me)
-        End Using
+        OpenDialog(Of NotesForm)()
     End Sub
 
 End Class
