@@ -36,8 +36,11 @@ Public Class QrSettingsTests
                     d.LevelQRadio.Checked = True
                     d.OkButton.PerformClick()
                 End Sub)
-            Assert.Equal({StringDecoder.GetString80(), CStr(ErrorCorrectionLevel.Q.Bits), "0"},
-                         File.ReadAllLines(Path.Combine(QrSettings.AppPath, "QrSettings.txt")))
+            ' A restart reads the saved choice back.
+            SaveChoice(StringDecoder.GetString79(), ErrorCorrectionLevel.M, 0)
+            GetType(QrSettings).TypeInitializer.Invoke(Nothing, Nothing)
+            Assert.Equal(StringDecoder.GetString80(), QrSettings.LevelName)
+            Assert.Equal(ErrorCorrectionLevel.Q, QrSettings.ErrorLevel)
 
             Drive(Of QrSettingsForm)(main.QrSettingsButton,
                 Sub(d)
@@ -63,6 +66,7 @@ Public Class QrSettingsTests
     <Fact>
     Public Sub TheLogoIsDrawnOnlyWhenSavedSoAndOnlyWhileItsFileExists()
         Using main As MainForm = StartMainForm()
+            File.Delete(QrSettings.AppPath & StringDecoder.GetString82())
             main.TextToEncodeBox.Text = "hello world"
             SaveChoice(StringDecoder.GetString81(), ErrorCorrectionLevel.H, 1)
             Dim captions = Drive(Of QrSettingsForm)(main.QrSettingsButton,

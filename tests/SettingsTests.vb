@@ -14,8 +14,10 @@ Public Class SettingsTests
                     d.SaveButton.PerformClick()
                     Assert.False(d.Visible)
                 End Sub)
-            Assert.Equal("42", File.ReadAllLines(StoredFile("SavedSettings.txt"))(0))
-            Assert.Equal("fifth", File.ReadAllLines(StoredFile("DefaultSettings.txt"))(3 + 4))
+            ' A restart reads both sets back from their files.
+            SavedSettings.ValueA1 = 0
+            DefaultSettings.Value5 = ""
+            GetType(DefaultSettings).TypeInitializer.Invoke(Nothing, Nothing)
             Drive(Of SettingsForm)(main.SettingsButton,
                 Sub(d)
                     Assert.Equal("42", d.ValueBoxA1.Text)
@@ -52,7 +54,10 @@ Public Class SettingsTests
                     d.CheckBox2.Checked = False
                     d.Button1.PerformClick()
                 End Sub)
-            Assert.Equal({"1", "0", "1", "1", "1", "1", "1"}, File.ReadAllLines(StoredFile("Einstellungen_Allgemein.txt")).Take(7))
+            ' A restart reads the choices back from the general config file.
+            VSETTING_GetImportExportReisen_Checked = 0
+            VSETTING_GetImportExportManoeverplan_Checked = 1
+            GetType(GeneralSettings).TypeInitializer.Invoke(Nothing, Nothing)
             Drive(Of OptionsForm)(main.OptionsButton,
                 Sub(d)
                     Assert.True(d.CheckBox1.Checked)

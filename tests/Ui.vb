@@ -49,10 +49,8 @@ Module Ui
         Return form.GetType().Assembly Is GetType(Form).Assembly
     End Function
 
-    ''' <summary>A shown main window, as the program starts it, with a fresh folder as the program's folder.</summary>
+    ''' <summary>A shown main window, as the program starts it.</summary>
     Function StartMainForm() As MainForm
-        QrSettings.AppPath = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(QrSettings.AppPath)
         Dim main As New MainForm()
         main.Show()
         Return main

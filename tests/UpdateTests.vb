@@ -11,6 +11,7 @@ Public Class UpdateTests
     Private Shared Function Prepare() As String
         File.WriteAllText(QrSettings.AppPath & StringDecoder.GetString495(), "")
         File.WriteAllText(QrSettings.AppPath & StringDecoder.GetString498(), "")
+        If Directory.Exists(QrSettings.AppPath & StringDecoder.GetString415()) Then Directory.Delete(QrSettings.AppPath & StringDecoder.GetString415(), True)
         Dim served As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         For Each name As String In Names
             WriteFile(Path.Combine(QrSettings.AppPath & StringDecoder.GetString415(), name), "old")
