@@ -11,7 +11,6 @@ Public Class QrSettingsTests
     End Sub
 
     Private Shared Sub PutLogo()
-        Directory.CreateDirectory(QrSettings.AppPath & Path.DirectorySeparatorChar & StringDecoder.GetString0())
         Using logo As New Bitmap(40, 40)
             Using canvas As Graphics = Graphics.FromImage(logo)
                 canvas.Clear(Color.Red)
