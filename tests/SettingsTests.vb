@@ -17,6 +17,7 @@ Public Class SettingsTests
             ' A restart reads both sets back from their files.
             SavedSettings.ValueA1 = 0
             DefaultSettings.Value5 = ""
+            GetType(SavedSettings).TypeInitializer.Invoke(Nothing, Nothing)
             GetType(DefaultSettings).TypeInitializer.Invoke(Nothing, Nothing)
             Drive(Of SettingsForm)(main.SettingsButton,
                 Sub(d)

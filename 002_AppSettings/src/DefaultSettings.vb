@@ -19,7 +19,7 @@ Public Module DefaultSettings
         Concat(Enumerable.Range(1, 39).Select(Function(i) "Value" & i)).ToArray()
 
     Sub New()
-        ReloadSettings()
+        ReadValues("DefaultSettings.txt", GetType(DefaultSettings), DefaultNames)
     End Sub
 
     Public Sub StoreSavedSettings()
@@ -31,8 +31,12 @@ Public Module DefaultSettings
     End Sub
 
     Public Sub ReloadSettings()
-        ReadValues("SavedSettings.txt", GetType(SavedSettings), SavedNames)
+        ReloadSavedSettings()
         ReadValues("DefaultSettings.txt", GetType(DefaultSettings), DefaultNames)
+    End Sub
+
+    Friend Sub ReloadSavedSettings()
+        ReadValues("SavedSettings.txt", GetType(SavedSettings), SavedNames)
     End Sub
 
     ''' <summary>

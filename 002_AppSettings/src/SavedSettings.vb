@@ -10,7 +10,7 @@ Public Module SavedSettings
         ValueA31, ValueA32, ValueA33, ValueA34, ValueA35, ValueA36 As Integer
 
     Sub New()
-        DefaultSettings.ReloadSettings()
+        DefaultSettings.ReloadSavedSettings()
     End Sub
 
 End Module
