@@ -92,6 +92,27 @@ Public Class QrSettingsTests
     End Sub
 
     <Fact>
+    Public Sub BrowseCopiesAnImageAsTheLogoAndKeepsTheLogoForAFileThatIsNoImage()
+        Using main As MainForm = StartMainForm()
+            Dim picked As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+            Using image As New Bitmap(30, 30)
+                image.Save(picked, Imaging.ImageFormat.Png)
+            End Using
+            File.Delete(QrSettings.AppPath & StringDecoder.GetString82())
+            Dim imageCaptions = Drive(Of QrSettingsForm)(main.QrSettingsButton, Sub(d) PickFile(d.BrowseButton, picked))
+            Assert.Equal({StringDecoder.GetString485()}, imageCaptions)
+            Assert.Equal(File.ReadAllBytes(picked), File.ReadAllBytes(QrSettings.AppPath & StringDecoder.GetString82()))
+
+            File.WriteAllText(picked, "no image")
+            Dim textCaptions = Drive(Of QrSettingsForm)(main.QrSettingsButton, Sub(d) PickFile(d.BrowseButton, picked))
+            Assert.Equal({StringDecoder.GetString480()}, textCaptions)
+            Using logo As New Bitmap(QrSettings.AppPath & StringDecoder.GetString82())
+                Assert.Equal(30, logo.Width)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GenerateIsRefusedWhileTheScreenDiffersFromTheSavedChoice()
         Using main As MainForm = StartMainForm()
             PutLogo()

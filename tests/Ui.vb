@@ -46,8 +46,27 @@ Module Ui
     End Function
 
     Private Function IsMessageBox(form As Form) As Boolean
-        Return form.GetType().Assembly Is GetType(Form).Assembly
+        Return form.GetType().DeclaringType Is GetType(MessageBox)
     End Function
+
+    ''' <summary>
+    ''' Clicks the browse button and, in the file dialog that it opens, enters the file's name and
+    ''' accepts it.
+    ''' </summary>
+    Sub PickFile(browse As Button, fileName As String)
+        Using answer As New Timer With {.Interval = 50}
+            AddHandler answer.Tick,
+                Sub()
+                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().DeclaringType Is GetType(CommonDialog))
+                    If dialog Is Nothing Then Return
+                    answer.Stop()
+                    dialog.Controls.OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                    dialog.AcceptButton.PerformClick()
+                End Sub
+            answer.Start()
+            browse.PerformClick()
+        End Using
+    End Sub
 
     ''' <summary>A shown main window, as the program starts it.</summary>
     Function StartMainForm() As MainForm

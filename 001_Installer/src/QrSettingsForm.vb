@@ -209,6 +209,8 @@ Public Class QrSettingsForm
                     Catch fx As Exception
 
                         MessageBox.Show(Resources.StringDecoder.GetString483() & fx.Message, Resources.StringDecoder.GetString480(), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        ' A file that is no image is not copied over the stored logo.
+                        Exit Sub
 
                     End Try
 
