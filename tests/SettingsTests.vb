@@ -28,6 +28,18 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub TheScrollBarMovesThePanelToItsNewPosition()
+        Using main As MainForm = StartMainForm()
+            Drive(Of SettingsForm)(main.SettingsButton,
+                Sub(d)
+                    ' The bar raises Scroll with the new position before it takes it as its Value.
+                    GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ContentScrollBar, {New ScrollEventArgs(ScrollEventType.ThumbTrack, 300)})
+                    Assert.Equal(-300, d.MainPanel.Top)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ABoxAThatIsNoNumberMakesSaveThrowBeforeAnythingIsStored()
         Using main As MainForm = StartMainForm()
             File.Delete(StoredFile("SavedSettings.txt"))

@@ -222,6 +222,6 @@ Public Class SettingsForm
     Private Sub ContentScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ContentScrollBar.Scroll
         ' Moves the panel up by the scroll value. Over the range 0 to 705, Top runs from 0 to
         ' -705, and the last visible row is the panel's bottom edge.
-        Me.MainPanel.Top = 0 - Me.ContentScrollBar.Value
+        Me.MainPanel.Top = 0 - e.NewValue
     End Sub
 End Class
