@@ -18,7 +18,7 @@ Public Class UpdateTests
             WriteFile(Path.Combine(served, name), "new " & name)
         Next
         File.WriteAllText(Path.Combine(served, "version.txt"), "9.9")
-        N.UpdateAddress = New Uri(served & Path.DirectorySeparatorChar).AbsoluteUri
+        Updater.UpdateAddress = New Uri(served & Path.DirectorySeparatorChar).AbsoluteUri
         Return QrSettings.AppPath & StringDecoder.GetString415()
     End Function
 

@@ -53,7 +53,7 @@ Public Class MainForm
     End Sub
 
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
-        ' The default instance, because module N drives its progress bar.
+        ' The default instance, because module Updater drives its progress bar.
         UpdateForm.ShowDialog(Me)
     End Sub
 

@@ -1,8 +1,8 @@
 ''' <summary>
 ''' The number of files that the update dialog counted before a run.
 ''' </summary>
-Module j
+Module CountedFiles
 
-    Public mv As Integer
+    Public Total As Integer
 
 End Module
