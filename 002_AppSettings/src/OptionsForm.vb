@@ -6,7 +6,7 @@ Imports Obfuscated
 ''' </summary>
 Public Class OptionsForm
 
-    Private Sub B_ProgrammOptionen_Tabs_Werkzeuge_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub OptionsForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' TextBox1 sits at x=663, so a 553-pixel width keeps its preset text outside the visible
         ' area.
         Width = 553
