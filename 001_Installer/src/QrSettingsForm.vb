@@ -36,16 +36,15 @@ Public Class QrSettingsForm
             LogoCheckBox.Checked = True
         End If
 
-        Dim tmp As String = Path.Combine(QrSettings.AppPath, Resources.StringDecoder.GetString0())
-        Dim tmp3 As String = Resources.StringDecoder.GetString478()
-        Dim tmp2 As String = Path.Combine(tmp, tmp3)
-        If (System.IO.File.Exists(tmp2)) Then
+        Dim logoFolder As String = Path.Combine(QrSettings.AppPath, Resources.StringDecoder.GetString0())
+        Dim logoPath As String = Path.Combine(logoFolder, Resources.StringDecoder.GetString478())
+        If (System.IO.File.Exists(logoPath)) Then
 
             Try
                 ' The image is copied into a new Bitmap so the file is released when the Using
                 ' block ends. Otherwise the file stays locked and the overwrite in
                 ' BrowseButton_Click fails.
-                Using img = Image.FromFile(tmp2)
+                Using img = Image.FromFile(logoPath)
                     PreviewPictureBox.Image = New Bitmap(img)
 
                 End Using
@@ -153,10 +152,8 @@ Public Class QrSettingsForm
 
         End If
 
-        Dim tmp As String = QrSettings.AppPath & Resources.StringDecoder.GetString82()
-
         ' This runs after the checkbox is read, so a missing logo file always saves 0.
-        If (System.IO.File.Exists(tmp) = False) Then
+        If (System.IO.File.Exists(QrSettings.AppPath & Resources.StringDecoder.GetString82()) = False) Then
             QrSettings.UseLogo = 0
 
         End If
@@ -169,26 +166,22 @@ Public Class QrSettingsForm
 
     Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
 
-        Dim tmp As String = QrSettings.AppPath
+        Dim logoFolder As String = Path.Combine(QrSettings.AppPath, Resources.StringDecoder.GetString0())
 
-        Dim tmp1 As String = Path.Combine(tmp, Resources.StringDecoder.GetString0())
-
-        Dim tmp2 As String = Resources.StringDecoder.GetString478()
-
-        Dim tmp3 As String = Path.Combine(tmp1, tmp2)
+        Dim logoPath As String = Path.Combine(logoFolder, Resources.StringDecoder.GetString478())
 
         Using OFD As New OpenFileDialog()
 
             With OFD
 
-                .InitialDirectory = tmp
+                .InitialDirectory = QrSettings.AppPath
                 .Filter = Resources.StringDecoder.GetString482()
                 .FilterIndex = 1
                 .RestoreDirectory = True
 
                 If .ShowDialog() = DialogResult.OK Then
 
-                    Dim tmpFn As String = .FileName
+                    Dim pickedFile As String = .FileName
 
                     ' The old preview is disposed first so its GDI resources are freed before it
                     ' is replaced.
@@ -198,7 +191,7 @@ Public Class QrSettingsForm
                     End If
 
                     Try
-                        Using img = Image.FromFile(tmpFn)
+                        Using img = Image.FromFile(pickedFile)
 
                             PreviewPictureBox.Image = New Bitmap(img)
 
@@ -215,9 +208,9 @@ Public Class QrSettingsForm
                     End Try
 
                     ' File.Copy does not create folders.
-                    If Not System.IO.Directory.Exists(tmp1) Then
+                    If Not System.IO.Directory.Exists(logoFolder) Then
 
-                        System.IO.Directory.CreateDirectory(tmp1)
+                        System.IO.Directory.CreateDirectory(logoFolder)
 
                     End If
 
@@ -225,9 +218,9 @@ Public Class QrSettingsForm
 
                         ' Overwriting replaces any earlier logo at the path the Load handler
                         ' previews.
-                        File.Copy(tmpFn, tmp3, True)
+                        File.Copy(pickedFile, logoPath, True)
 
-                        MessageBox.Show(Resources.StringDecoder.GetString484() & tmp3, Resources.StringDecoder.GetString485(), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(Resources.StringDecoder.GetString484() & logoPath, Resources.StringDecoder.GetString485(), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     Catch fx As Exception
 
