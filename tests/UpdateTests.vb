@@ -35,7 +35,7 @@ Public Class UpdateTests
                 Sub(d)
                     Assert.EndsWith(StringDecoder.GetString50() & "9.9", d.Label1.Text)
                     d.Button1.PerformClick()
-                    Assert.Equal(3, d.ProgressBar1.Value)
+                    Assert.Equal(Names.Length, d.ProgressBar1.Value)
                     Assert.Equal(StringDecoder.GetString502(), d.Label2.Text)
                 End Sub)
             Assert.Equal(Names.Select(Function(name) "new " & name), Names.Select(Function(name) File.ReadAllText(Path.Combine(counted, name))))
