@@ -18,25 +18,29 @@ Public Module DefaultSettings
     Private ReadOnly DefaultNames As String() = {NameOf(GroupOneTitle), NameOf(GroupTwoTitle), NameOf(GroupThreeTitle)}.
         Concat(Enumerable.Range(1, 39).Select(Function(i) "Value" & i)).ToArray()
 
+    Private Const SavedFile As String = "SavedSettings.txt"
+
+    Private Const DefaultFile As String = "DefaultSettings.txt"
+
     Sub New()
-        ReadValues("DefaultSettings.txt", GetType(DefaultSettings), DefaultNames)
+        ReadValues(DefaultFile, GetType(DefaultSettings), DefaultNames)
     End Sub
 
     Public Sub StoreSavedSettings()
-        WriteValues("SavedSettings.txt", GetType(SavedSettings), SavedNames)
+        WriteValues(SavedFile, GetType(SavedSettings), SavedNames)
     End Sub
 
     Public Sub SaveSettings()
-        WriteValues("DefaultSettings.txt", GetType(DefaultSettings), DefaultNames)
+        WriteValues(DefaultFile, GetType(DefaultSettings), DefaultNames)
     End Sub
 
     Public Sub ReloadSettings()
         ReloadSavedSettings()
-        ReadValues("DefaultSettings.txt", GetType(DefaultSettings), DefaultNames)
+        ReadValues(DefaultFile, GetType(DefaultSettings), DefaultNames)
     End Sub
 
     Friend Sub ReloadSavedSettings()
-        ReadValues("SavedSettings.txt", GetType(SavedSettings), SavedNames)
+        ReadValues(SavedFile, GetType(SavedSettings), SavedNames)
     End Sub
 
     ''' <summary>
