@@ -11,15 +11,16 @@ Public Class UpdateTests
     Private Shared Function Prepare() As String
         File.WriteAllText(QrSettings.AppPath & StringDecoder.GetString495(), "")
         File.WriteAllText(QrSettings.AppPath & StringDecoder.GetString498(), "")
-        If Directory.Exists(QrSettings.AppPath & StringDecoder.GetString415()) Then Directory.Delete(QrSettings.AppPath & StringDecoder.GetString415(), True)
+        Dim counted As String = QrSettings.AppPath & StringDecoder.GetString415()
+        If Directory.Exists(counted) Then Directory.Delete(counted, True)
         Dim served As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         For Each name As String In Names
-            WriteFile(Path.Combine(QrSettings.AppPath & StringDecoder.GetString415(), name), "old")
+            WriteFile(Path.Combine(counted, name), "old")
             WriteFile(Path.Combine(served, name), "new " & name)
         Next
         File.WriteAllText(Path.Combine(served, "version.txt"), "9.9")
         Updater.UpdateAddress = New Uri(served & Path.DirectorySeparatorChar).AbsoluteUri
-        Return QrSettings.AppPath & StringDecoder.GetString415()
+        Return counted
     End Function
 
     Private Shared Sub WriteFile(filePath As String, text As String)
